@@ -58,6 +58,7 @@ skip:
         If OwnerLabel.Text = "" Then OwnerLabel.Text = "Not Entered"
         If EMLabel.Text = "" Then EMLabel.Text = "Not Entered"
         UserNameAndEmail = UserName & " " & EMail
+        ReDim TheCharacterIs(UserNameAndEmail.Length), CharacterNumberIs(UserNameAndEmail.Length), NewCharacterNumberIs(UserNameAndEmail.Length), NewCharacterIs(UserNameAndEmail.Length)
         GenerateSerial()
         ' Registration needs both a matching serial and both owner fields. Otherwise Registered
         ' keeps whatever value it already had.
