@@ -544,7 +544,7 @@ Partial Module Calcs
         Form2.Depth2.Items.Insert(31, 40)
         Form2.Depth2.Items.Insert(32, 41)
         Form2.Depth2.Items.Insert(33, 42)
-        Form1.Dive1DepthUnit.Image = My.Resources.Meter
+        Form2.Dive2DepthUnit.Image = My.Resources.Meter
     End Sub
 
     ''' <summary>
@@ -746,7 +746,7 @@ Partial Module Calcs
         Form2.Depth2.Items.Insert(84, 136)
         Form2.Depth2.Items.Insert(85, 138)
         Form2.Depth2.Items.Insert(86, 140)
-        Form1.Dive1DepthUnit.Image = My.Resources.Feet
+        Form2.Dive2DepthUnit.Image = My.Resources.Feet
     End Sub
 
 #End Region
