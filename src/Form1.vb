@@ -159,7 +159,7 @@ skip:
             End If
 
             Form2.O21S.Text = Dive1O2ExpTextBox.Text 'This sets the O2 exposure for the next dive
-            Dive2StartO2Exp = CSng(Form2.O21S.Text) 'This sets the O2 exposure for the next dive
+            Dive2StartO2Exp = Fix(Dive1O2Exp) + 1 'This sets the O2 exposure for the next dive, as the box shows it
 
             ' Warnings above 2 turn the group red. An empty group with no such warning turns it
             ' lime.
