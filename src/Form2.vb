@@ -28,6 +28,7 @@ Public Class Form2
         ResetButton02.Location = ResetButtonUpPosition
         SIHours.Text = 0
         SIMinutes.Text = 0
+        SerfaceTimeMinutes = 0
         ReSetNextDive()
         ConvertPG()
         ConvertO2()
