@@ -25,6 +25,18 @@ Public Class Form1
             ImperialDepth()
         End If
 
+        ' The picture buttons sit one pixel down and right while pressed, and go back when let go.
+        NextDiveButtonUpPosition = NextDiveButton.Location
+        NextDiveButtonDownPosition = NextDiveButton.Location + New Size(1, 1)
+        PreviousDiveButtonUpPosition = Form2.PreviousDiveButton.Location
+        PreviousDiveButtonDownPosition = Form2.PreviousDiveButton.Location + New Size(1, 1)
+        BigButtonUpPosition = AboutButton.Location
+        BigButtonDownPosition = AboutButton.Location + New Size(1, 1)
+        NewDiveButtonUpPosition = ResetButton01.Location
+        NewDiveButtonDownPosition = ResetButton01.Location + New Size(1, 1)
+        ResetButtonUpPosition = Form2.ResetButton02.Location
+        ResetButtonDownPosition = Form2.ResetButton02.Location + New Size(1, 1)
+
         ReSetAll() 'Start up resets all dive values to refresh form 1
         CheckWhatsEnabeledForm1()
         'Conditionas and On Error - Added 090805
