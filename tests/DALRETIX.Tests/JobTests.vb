@@ -91,8 +91,11 @@ Public Class JobTests
         Using app As New Program()
             app.Run(Sub()
                         FirstDive("10", "150")
-                        Pick(Form1.PG1, "C")
+                        ' "+" is a prior exposure over 100.
+                        Pick(Form1.Dive1O2ExpTextBox, "+")
                         Assert.Equal({"0", "0", "0", "?"}, {Form1.Depth1.Text, Form1.ABT1.Text, Form1.Stop1.Text, Form1.Dive1FO2TextBox.Text})
+                        Assert.Equal("+", Form2.O21S.Text)
+                        Pick(Form1.PG1, "C")
                         Assert.False(Form1.Depth1.Enabled)
                         Assert.Equal("C", Form2.PG1S.Text)
                         Assert.Equal("C", Form2.PG2.Text)
