@@ -3043,7 +3043,7 @@ Partial Module Calcs
 					Exit Sub
 				End If
 				
-				If DiveBT <= 18 Then
+				If DiveBT <= 17 Then
 					DivePG = "G" 'Pressure Group
 					Exit Sub
 				End If
@@ -3151,17 +3151,17 @@ Partial Module Calcs
 				End If
 				
 				If DiveBT <= 15 Then
-					DivePG = "D" 'Pressure Group
+					DivePG = "G" 'Pressure Group
 					Exit Sub
 				End If
 				
 				If DiveBT <= 16 Then
-					DivePG = "E" 'Pressure Group
+					DivePG = "G" 'Pressure Group
 					Exit Sub
 				End If
 				
 				If DiveBT <= 18 Then
-					DivePG = "F" 'Pressure Group
+					DivePG = "G" 'Pressure Group
 					Exit Sub
 				End If
 				

@@ -27,6 +27,9 @@ Public Class RuleTests
         Assert.Equal("U/3/0", Dive(False, 60, 50))
         Assert.Equal("/8/3", Dive(False, 60, 58))
         Assert.Equal("/15/4", Dive(False, 60, 61))
+        ' A longer time never gives a lower group: G past F at 80 ft, H past G at 75 ft.
+        Assert.Equal("G/0/0", Dive(False, 80, 16))
+        Assert.Equal("H/0/0", Dive(False, 75, 18))
     End Sub
 
     <Fact>
