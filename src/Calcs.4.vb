@@ -322,7 +322,7 @@ Partial Module Calcs
                 Form2.PG1S.BackColor = Color.Lime
             End If
         ElseIf Form1.PG1.Text = "K" Then
-            ' For K, 72 minutes passes 71 but not 124, which gives B. The first drop comes after
+            ' For K, 77 minutes passes 76 but not 124, which gives B. The first drop comes after
             ' only 4 minutes.
             If SerfaceTimeTotalMinutes >= 0 Then
                 Form2.PG1S.Text = "K"
@@ -360,7 +360,7 @@ Partial Module Calcs
                 Form2.PG1S.Text = "C"
                 Form2.PG1S.BackColor = Form2.BackColor
             End If
-            If SerfaceTimeTotalMinutes > 71 Then
+            If SerfaceTimeTotalMinutes > 76 Then
                 Form2.PG1S.Text = "B"
                 Form2.PG1S.BackColor = Form2.BackColor
             End If

@@ -100,6 +100,11 @@ Public Class RuleTests
                         Assert.Equal(Color.Lime, Form2.PG1S.BackColor)
                         Assert.Equal("", Form2.PG2.Text)
                         Assert.False(Form2.Depth2.Enabled)
+                        ' K after 75 minutes is C: B only past 76.
+                        Pick(Form1.PG1, "K")
+                        Pick(Form2.SIHours, "1")
+                        Pick(Form2.SIMinutes, "15")
+                        Assert.Equal("C", Form2.PG1S.Text)
                     End Sub)
         End Using
     End Sub
