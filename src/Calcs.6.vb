@@ -641,8 +641,8 @@ Partial Module Calcs
                 End If
                 If ((DiveDepth > 10)) Then
                     DiveRNT = 35
-                    DiveBTL = 122
-                    DiveBTLB = 94
+                    DiveBTL = 112
+                    DiveBTLB = 88
                 End If
                 If ((DiveDepth > 12)) Then
                     DiveRNT = 29
@@ -1914,7 +1914,7 @@ Partial Module Calcs
                 If ((DiveDepth > 40)) Then
                     DiveRNT = 15
                     DiveBTL = 85
-                    DiveBTLB = 86
+                    DiveBTLB = 67
                 End If
                 If ((DiveDepth > 45)) Then
                     DiveRNT = 13
@@ -2090,7 +2090,7 @@ Partial Module Calcs
             ElseIf (Dive2StartPG = "D") Then
                 'Depth Range 0-130 FSW (Square Profile)
                 If ((DiveDepth >= 0)) Then
-                    DiveRNT = 39
+                    DiveRNT = 29
                     DiveBTL = 178
                     DiveBTLB = 127
                 End If
@@ -2883,13 +2883,13 @@ Partial Module Calcs
                     DiveBTLB = 0
                 End If
                 If ((DiveDepth > 90)) Then
-                    DiveRNT = 17
-                    DiveBTL = 3
+                    DiveRNT = 18
+                    DiveBTL = 4
                     DiveBTLB = 0
                 End If
                 If ((DiveDepth > 95)) Then
-                    DiveRNT = 18
-                    DiveBTL = 4
+                    DiveRNT = 17
+                    DiveBTL = 3
                     DiveBTLB = 0
                 End If
                 If ((DiveDepth > 100)) Then

@@ -59,7 +59,22 @@ Public Class RuleTests
         Calcs.Dive2StartPG = "C"
         Calcs.CalculateRNTandBTL()
         Assert.Equal({10.0!, 209.0!, 145.0!}, {Calcs.DiveRNT, Calcs.DiveBTL, Calcs.DiveBTLB})
+        ' A group with more nitrogen never gets more time than the group before it.
+        Assert.Equal("29/178/127", Limits(False, "D", 30))
+        Assert.Equal("15/85/67", Limits(False, "B", 45))
+        Assert.Equal("18/4/0", Limits(False, "L", 95))
+        Assert.Equal("17/3/0", Limits(False, "L", 100))
+        Assert.Equal("35/112/88", Limits(True, "G", 12))
     End Sub
+
+    ''' <summary>Residual time and both limits of CalculateRNTandBTL for a group and a depth.</summary>
+    Private Shared Function Limits(ByVal metric As Boolean, ByVal group As String, ByVal depth As Single) As String
+        Calcs.IsMetric = metric
+        Calcs.Dive2StartPG = group
+        Calcs.DiveDepth = depth
+        Calcs.CalculateRNTandBTL()
+        Return Calcs.DiveRNT & "/" & Calcs.DiveBTL & "/" & Calcs.DiveBTLB
+    End Function
 
     <Fact>
     Sub DoO2Exposure_TopBandCountsAndPast1Point6Blocks()
