@@ -217,7 +217,7 @@ Partial Module Calcs
         ElseIf Not DiveO2pp > 1.5 Then
             MaxO2ppMinutes = CSng((100 - Dive2StartO2Exp) / 0.8333333333333333 - Dive2RNT)
         ElseIf Not DiveO2pp > 1.6 Then
-            MaxO2ppMinutes = CSng((100 - Dive2StartO2Exp) / 0.8333333333333333 - Dive2RNT)
+            MaxO2ppMinutes = CSng((100 - Dive2StartO2Exp) / 2.2222222222222222 - Dive2RNT)
         Else
             ' Above 1.6, no bottom time is allowed.
             MaxO2ppMinutes = 0
@@ -282,7 +282,7 @@ Partial Module Calcs
         ElseIf Not DiveO2pp > 1.5 Then
             DiveO2Exp = CSng(DiveBTMinutes * 0.8333333333333333)
         ElseIf Not DiveO2pp > 1.6 Then
-            DiveO2Exp = CSng(DiveBTMinutes * 0.8333333333333333)
+            DiveO2Exp = CSng(DiveBTMinutes * 2.2222222222222222)
         Else
             ' 101 always exceeds the 100 limit that callers test against.
             DiveO2Exp = 101

@@ -78,10 +78,11 @@ Public Class RuleTests
 
     <Fact>
     Sub DoO2Exposure_TopBandCountsAndPast1Point6Blocks()
-        Calcs.DiveBT = 60
+        ' 1.6 bar allows 45 minutes: 30 minutes there is two thirds of the limit.
+        Calcs.DiveBT = 30
         Calcs.DiveO2pp = 1.55
         Calcs.DoO2Exposure()
-        Assert.Equal(50, Calcs.DiveO2Exp, 3)
+        Assert.Equal(66.667, Calcs.DiveO2Exp, 3)
         Calcs.DiveO2pp = 1.61
         Calcs.DoO2Exposure()
         Assert.Equal(101, Calcs.DiveO2Exp)
@@ -97,6 +98,10 @@ Public Class RuleTests
         Calcs.DoMaxO2ppTime()
         ' 70 points left at 0.56 a minute is 126 minutes, less the 20 already carried.
         Assert.Equal({106.0!, 50.0!}, {Calcs.Dive2BTL, Calcs.Dive2BTLB})
+        ' At 1.55 the 1.6 band's rate leaves 70 / 2.222 - 20, 11 minutes.
+        Calcs.Dive2O2pp = 1.55
+        Calcs.DoMaxO2ppTime()
+        Assert.Equal({11.0!, 11.0!}, {Calcs.Dive2BTL, Calcs.Dive2BTLB})
         Calcs.Dive2O2pp = 1.7
         Calcs.DoMaxO2ppTime()
         Assert.Equal({0.0!, 0.0!}, {Calcs.Dive2BTL, Calcs.Dive2BTLB})
