@@ -141,12 +141,11 @@ Partial Module Calcs
 #End Region
 #Region " Next O2 , New Depth, Start Numbers"
     ''' <summary>
-    ''' Clears the surface interval and second dive first, so they cannot keep figures from an
-    ''' earlier first-dive depth.
+    ''' Clears the surface interval first and the second dive once the exposure is cleared, so they
+    ''' cannot keep figures from an earlier first-dive depth.
     ''' </summary>
     Public Sub Do_Depth1()
         ReSetSI()
-        ReSetNextDive()
         ' CType throws if the text is not a number, so nothing below runs.
         Dive1Depth = CType(Form1.Depth1.Text, Single)
         ' DiveFO2 and DiveDepth are set before DoEAD, and DiveEAD and DiveO2pp are read after it.
@@ -163,6 +162,7 @@ Partial Module Calcs
         Dive1O2Exp = 0
         Form1.Dive1O2ExpTextBox.Text = CStr(Dive1O2Exp)
         Form1.Dive1O2ExpTextBox.BackColor = Form1.BackColor
+        ReSetNextDive()
         Dive1Stop = 0
         Form1.Stop1.Text = CStr(Dive1Stop)
         Form1.Stop1.ForeColor = Color.Green

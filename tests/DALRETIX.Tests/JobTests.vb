@@ -49,7 +49,10 @@ Public Class JobTests
         Using app As New Program()
             app.Run(Sub()
                         Pick(Form1.Dive1FO2TextBox, "32")
+                        FirstDive("12", "20")
                         Pick(Form1.Depth1, "30")
+                        ' The new depth clears the exposure on both forms.
+                        Assert.Equal({"0", "0"}, {Form1.Dive1O2ExpTextBox.Text, Form2.O21S.Text})
                         ' 30 m on 32 % is about 24.4 m of air: the 25 m limits.
                         Assert.Equal("23", Form1.BTLimitNoStop1.Text)
                         Assert.Equal("29", Form1.BTLimitWithStop1.Text)
