@@ -129,7 +129,7 @@ skip:
             BTLimitWithStop1.Text = CStr(Dive1WithStopLimit)
             WarningMesageDive1.Visible = False
             Dive1O2Exp = If(Dive1O2ExpTextBox.Text = "+", 101, CSng(Dive1O2ExpTextBox.Text)) '"+" is over 100, as in DoO2Exposure
-            Dive1FO2 = 21
+            Dive1FO2 = 0.21
             Dive1FO2TextBox.Text = "?" 'This will set the FO2 if the user selects and O2 Exp But Cancels or Does Not Select a FO2
             Dive1O2ExpTextBox.BackColor = Color.White
             Depth1.Enabled = False
@@ -306,7 +306,7 @@ skip:
             BTLimitWithStop1.Text = CStr(Dive1WithStopLimit)
             WarningMesageDive1.Visible = False
             Dive1O2Exp = If(Dive1O2ExpTextBox.Text = "+", 101, CSng(Dive1O2ExpTextBox.Text)) '"+" is over 100, as in DoO2Exposure
-            Dive1FO2 = 21
+            Dive1FO2 = 0.21
             Dive1FO2TextBox.Text = "?" 'This will set the FO2 if the user selects and O2 Exp But Cancels or Does Not Select a FO2
             Dive1O2ExpTextBox.BackColor = Color.White
             Depth1.Enabled = False

@@ -100,6 +100,7 @@ Public Class JobTests
                         Assert.Equal("+", Form2.O21S.Text)
                         Pick(Form1.PG1, "C")
                         Assert.False(Form1.Depth1.Enabled)
+                        Assert.Equal(0.21!, Calcs.Dive1FO2)
                         Assert.Equal("C", Form2.PG1S.Text)
                         Assert.Equal("C", Form2.PG2.Text)
                         Pick(Form1.Dive1O2ExpTextBox, "40")
