@@ -48,6 +48,7 @@ Public Class Form1
         ' Only every second byte is taken, one character per pair. Bytes 0 to 70 give the
         ' 36-character name, and bytes 566 to 638 give the 37-character e-mail.
         Dim ownerBytes As Byte() = CType(ControlPanelKey.GetValue("owner"), Byte())
+        ControlPanelKey.Close()
         Dim i As Integer = 0
         For i = 0 To 71 Step 2
             DeviceOwnerName = DeviceOwnerName & Chr(ownerBytes(i))
