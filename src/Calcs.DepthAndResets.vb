@@ -2,22 +2,6 @@ Option Strict Off
 Option Explicit On
 Partial Module Calcs
 
-#Region " Depth and FO2 and I/P"
-    'Form1
-    'Mod(Dive)
-    'Mod(Dive)
-    'Mod(Dive)
-    'Form1
-    'Form2
-    'Form2
-    'Form2
-    'Form2
-    'Form2
-    'Form2
-    'Form1
-    'Form2
-
-#End Region
     ''' <summary>
     ''' Shows the suggested maximum depth for a following dive, based on the first dive's depth. The
     ''' label and pictures stay hidden when this exits early.

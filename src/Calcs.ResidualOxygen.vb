@@ -1,7 +1,3 @@
-Imports Timer = System.Windows.Forms.Timer
-Imports ListBox = System.Windows.Forms.ListBox
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-
 Partial Module Calcs
 
 #Region "CONVERT OXYGEN"
