@@ -144,7 +144,7 @@ skip:
         If ABT1.Focused = True Then
             ' The O2 exposure box is cleared to 0 here, before the new dive result is written back
             ' to it.
-            Dive1O2ExpTextBox.Text = CStr(0)
+            Dive1O2ExpTextBox.Text = "0"
             Dive1ABT = CSng(ABT1.Text)
             WarningMesageDive1.Visible = False
             Dive1Warning = 0
@@ -242,9 +242,9 @@ skip:
     Private Sub ResetButton01_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ResetButton01.MouseUp
         ResetButton01.Location = NewDiveButtonUpPosition
         ' The FO2 box gets focus both before and after ReSetAll.
-        Dive1FO2TextBox.Focus().Equals(True)
+        Dive1FO2TextBox.Focus()
         ReSetAll()
-        Dive1FO2TextBox.Focus().Equals(True)
+        Dive1FO2TextBox.Focus()
         CheckWhatsEnabeledForm1()
     End Sub
 

@@ -39,7 +39,7 @@ Public Class Form2
         Else
             Dive2FO2TextBox.Text = Form1.Dive1FO2TextBox.Text
         End If
-        Dive2FO2TextBox.Focus().Equals(True)
+        Dive2FO2TextBox.Focus()
         DoNextMaxDepth()
     End Sub
     Private Sub SIMinutes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SIMinutes.SelectedIndexChanged
@@ -76,7 +76,7 @@ Public Class Form2
             Dive2O2ExpTextBox.Text = O21S.Text
             Dive2O2ExpTextBox.BackColor = Me.BackColor
             Dive2Stop = 0
-            Stop2.Text = System.Convert.ToSingle(Dive2Stop)
+            Stop2.Text = CStr(Dive2Stop)
             Stop2.ForeColor = System.Drawing.Color.Green
             Dive2PG = PG1S.Text
             PG2.Text = Dive2PG
@@ -142,7 +142,7 @@ Public Class Form2
             If Dive2Stop > 3 Then
                 Stop2.ForeColor = System.Drawing.Color.Red
             End If
-            Stop2.Text = System.Convert.ToSingle(Dive2Stop)
+            Stop2.Text = CStr(Dive2Stop)
             PG2.Text = Dive2PG
             If Dive2Warning > 0 Then
                 WarningMesageDive2.Visible = True
